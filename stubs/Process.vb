@@ -6,9 +6,7 @@
 ' scheme, and waits for it to finish, as Mono means to.
 Public Class Process
 
-    Public Shared Function Start(fileName As String) As System.Diagnostics.Process
-        Dim opener = System.Diagnostics.Process.Start(New ProcessStartInfo("xdg-open", """" & fileName & """") With {.UseShellExecute = False})
-        opener.WaitForExit()
-        Return opener
-    End Function
+    Public Shared Sub Start(fileName As String)
+        System.Diagnostics.Process.Start(New ProcessStartInfo("xdg-open", """" & fileName & """") With {.UseShellExecute = False}).WaitForExit()
+    End Sub
 End Class
